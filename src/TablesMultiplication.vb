@@ -52,7 +52,7 @@ Public Class TablesMultiplication
                         rt.SelectionColor = Color.Green
                         rt.Select(strindex + 1, 1)
                         rt.SelectionColor = Color.Red
-                        strindex = strindex + 3
+                        strindex = strindex + 4
                     Else
                         strindex = strindex + 2
                     End If

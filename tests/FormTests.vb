@@ -90,6 +90,12 @@ Public Class FormTests
             Dim twelve = Sum(form, "3 x 4 = 12")
             Assert.Equal({Color.Blue, Color.Blue, Color.Black, Color.Blue, Color.Blue, Color.Blue, Color.Black, Color.Blue,
                           Color.Red}, Colours(twelve))
+            ' A three-digit word before the last one moves the colouring on by four characters.
+            twelve.Text = "100 x 2 = 200"
+            Tabs(form).Refresh()
+            Application.DoEvents()
+            Assert.Equal({Color.Green, Color.Red, Color.Black, Color.Black, Color.Green, Color.Red},
+                         {0, 1, 4, 8, 10, 11}.Select(Function(i) ColourAt(twelve, i)).ToArray())
         End Using
     End Sub
 
