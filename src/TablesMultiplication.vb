@@ -63,7 +63,7 @@ Public Class TablesMultiplication
     End Sub
 
 
-    Private Sub TablesAddition_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub TablesMultiplication_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim screen_width As Double = Screen.PrimaryScreen.WorkingArea.Width
         Dim screen_height As Double = Screen.PrimaryScreen.WorkingArea.Height
         Me.Left = 2
