@@ -1,11 +1,9 @@
 Public Class TablesMultiplication
-    Dim index1 As Integer
     Dim ctlTab As TabControl
 
     Private Sub TabControl1_DrawItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles TabControl1.DrawItem
         ' Get the tabcontrol 
         ctlTab = CType(sender, TabControl)
-        index1 = e.Index       'get the index of the tab being painted
 
         Dim g As Graphics = e.Graphics           'pass Graphics object
         Dim tabName As String = ctlTab.TabPages(e.Index).Text     'pull out the text
@@ -64,7 +62,6 @@ Public Class TablesMultiplication
 
 
     Private Sub TablesMultiplication_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim screen_width As Double = Screen.PrimaryScreen.WorkingArea.Width
         Dim screen_height As Double = Screen.PrimaryScreen.WorkingArea.Height
         Me.Left = 2
         ' Puts the form's bottom edge at the height of the primary screen's working area.
