@@ -20,7 +20,7 @@ Public Class TablesMultiplication
             If TypeOf c Is RichTextBox Then
                 Dim rt As RichTextBox = CType(c, RichTextBox)
                 Dim pos, i, strindex As Integer
-                Dim delminator() As Char = {" "}
+                Dim delimiter() As Char = {" "}
                 Dim words() As String
                 ' Find returns -1 when the sign is missing, and only the first match is coloured.
                 pos = rt.Find("x", RichTextBoxFinds.None)
@@ -34,7 +34,7 @@ Public Class TablesMultiplication
                     rt.Select(pos, 1)
                     rt.SelectionColor = Color.Black
                 End If
-                words = rt.Text.Split(delminator)
+                words = rt.Text.Split(delimiter)
                 strindex = 0
 
                 ' strindex follows the start of each word, assuming single spaces: a one-character
